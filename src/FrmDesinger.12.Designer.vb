@@ -1,0 +1,6 @@
+Imports DevExpress.DashboardCommon
+
+Partial Class FrmDesinger
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmDesinger
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class
