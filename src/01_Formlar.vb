@@ -1,61 +1,7 @@
 Imports DevExpress.XtraSplashScreen
 
-Partial Public Class Frm_Tasarim
+Partial Public Class FrmDesinger
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-    ''' <summary>
-    ''' WithEvents lets event handlers on these ribbon items be bound with Handles clauses. The
-    ''' items stay Nothing until InitializeComponent runs.
-    ''' </summary>
-    Friend WithEvents GalleryChartLegendPositionItem1 As DevExpress.DashboardWin.Bars.GalleryChartLegendPositionItem
-    Friend WithEvents GalleryChartSeriesTypeItem1 As DevExpress.DashboardWin.Bars.GalleryChartSeriesTypeItem
-    Friend WithEvents GalleryScatterChartLegendPositionItem1 As DevExpress.DashboardWin.Bars.GalleryScatterChartLegendPositionItem
-    Friend WithEvents GalleryRangeFilterSeriesTypeItem1 As DevExpress.DashboardWin.Bars.GalleryRangeFilterSeriesTypeItem
-    Friend WithEvents GalleryMapLegendPositionItem1 As DevExpress.DashboardWin.Bars.GalleryMapLegendPositionItem
-    Friend WithEvents GalleryWeightedLegendPositionItem1 As DevExpress.DashboardWin.Bars.GalleryWeightedLegendPositionItem
-    Friend WithEvents DateFilterTypeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterTypeBarItem
-    Friend WithEvents DateFilterExactTypeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterExactTypeBarItem
-    Friend WithEvents DateFilterFromTypeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterFromTypeBarItem
-    Friend WithEvents DateFilterToTypeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterToTypeBarItem
-    Friend WithEvents DateFilterRangeTypeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterRangeTypeBarItem
-    Friend WithEvents DateFilterArrangementModeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterArrangementModeBarItem
-    Friend WithEvents DateFilterAutoHeightArrangementModeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterAutoHeightArrangementModeBarItem
-    Friend WithEvents DateFilterHorizontalArrangementModeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterHorizontalArrangementModeBarItem
-    Friend WithEvents DateFilterVerticalArrangementModeBarItem1 As DevExpress.DashboardWin.Bars.DateFilterVerticalArrangementModeBarItem
-    Friend WithEvents DateFilterDatePickerLocationBarItem1 As DevExpress.DashboardWin.Bars.DateFilterDatePickerLocationBarItem
-    Friend WithEvents DateFilterFarDatePickerLocationBarItem1 As DevExpress.DashboardWin.Bars.DateFilterFarDatePickerLocationBarItem
-    Friend WithEvents DateFilterNearDatePickerLocationBarItem1 As DevExpress.DashboardWin.Bars.DateFilterNearDatePickerLocationBarItem
-    Friend WithEvents DateFilterHiddenDatePickerLocationBarItem1 As DevExpress.DashboardWin.Bars.DateFilterHiddenDatePickerLocationBarItem
-    Friend WithEvents DateFilterEditDateTimePeriodsBarItem1 As DevExpress.DashboardWin.Bars.DateFilterEditDateTimePeriodsBarItem
-    Friend WithEvents ShowGroupCaptionBarItem1 As DevExpress.DashboardWin.Bars.ShowGroupCaptionBarItem
-    Friend WithEvents EditGroupNamesBarItem1 As DevExpress.DashboardWin.Bars.EditGroupNamesBarItem
-    Friend WithEvents TabPageMasterFilterBarItem1 As DevExpress.DashboardWin.Bars.TabPageMasterFilterBarItem
-    Friend WithEvents TabPageIgnoreMasterFilterBarItem1 As DevExpress.DashboardWin.Bars.TabPageIgnoreMasterFilterBarItem
-    Friend WithEvents ShowTabPageCaptionBarItem1 As DevExpress.DashboardWin.Bars.ShowTabPageCaptionBarItem
-    Friend WithEvents EditTabPageNamesBarItem1 As DevExpress.DashboardWin.Bars.EditTabPageNamesBarItem
-    Friend WithEvents DisplayItemAsTabPageBarItem1 As DevExpress.DashboardWin.Bars.DisplayItemAsTabPageBarItem
-    Friend WithEvents ReorderTabsBarItem1 As DevExpress.DashboardWin.Bars.ReorderTabsBarItem
-    Friend WithEvents PivotLayoutRibbonPageGroup1 As DevExpress.DashboardWin.Bars.PivotLayoutRibbonPageGroup
-    Friend WithEvents DateFilterToolsRibbonPageCategory1 As DevExpress.DashboardWin.Bars.DateFilterToolsRibbonPageCategory
-    Friend WithEvents DataRibbonPage18 As DevExpress.DashboardWin.Bars.DataRibbonPage
-    Friend WithEvents ınteractivitySettingsRibbonPageGroup17 As DevExpress.DashboardWin.Bars.InteractivitySettingsRibbonPageGroup
-    Friend WithEvents DashboardItemDesignRibbonPage19 As DevExpress.DashboardWin.Bars.DashboardItemDesignRibbonPage
-    Friend WithEvents DateFilterLayoutRibbonPageGroup1 As DevExpress.DashboardWin.Bars.DateFilterLayoutRibbonPageGroup
-    Friend WithEvents DateFilterInteractivityRibbonPageGroup1 As DevExpress.DashboardWin.Bars.DateFilterInteractivityRibbonPageGroup
-    Friend WithEvents TabPageToolsRibbonPageCategory1 As DevExpress.DashboardWin.Bars.TabPageToolsRibbonPageCategory
-    Friend WithEvents DataRibbonPage19 As DevExpress.DashboardWin.Bars.DataRibbonPage
-    Friend WithEvents MasterFilterRibbonPageGroup13 As DevExpress.DashboardWin.Bars.MasterFilterRibbonPageGroup
-    Friend WithEvents DashboardItemDesignRibbonPage20 As DevExpress.DashboardWin.Bars.DashboardItemDesignRibbonPage
-    Friend WithEvents CommonItemDesignRibbonPageGroup19 As DevExpress.DashboardWin.Bars.CommonItemDesignRibbonPageGroup
-    Friend WithEvents TabPageLayoutRibbonPageGroup1 As DevExpress.DashboardWin.Bars.TabPageLayoutRibbonPageGroup
-    Friend WithEvents TabContainerToolsRibbonPageCategory1 As DevExpress.DashboardWin.Bars.TabContainerToolsRibbonPageCategory
-    Friend WithEvents DashboardItemDesignRibbonPage21 As DevExpress.DashboardWin.Bars.DashboardItemDesignRibbonPage
-    Friend WithEvents TabContainerReorderTabsRibbonPageGroup1 As DevExpress.DashboardWin.Bars.TabContainerReorderTabsRibbonPageGroup
-    Friend WithEvents TabContainerOperationRibbonPageGroup1 As DevExpress.DashboardWin.Bars.TabContainerOperationRibbonPageGroup
-    Friend WithEvents TabPageOperationRibbonPageGroup1 As DevExpress.DashboardWin.Bars.TabPageOperationRibbonPageGroup
-    Friend WithEvents FederationDataSourceQueryRibbonPageGroup1 As DevExpress.DashboardWin.Bars.FederationDataSourceQueryRibbonPageGroup
-    Friend WithEvents MongoDBDataSourceQueryRibbonPageGroup1 As DevExpress.DashboardWin.Bars.MongoDBDataSourceQueryRibbonPageGroup
-    Friend WithEvents SkinPaletteGalleryRibbonPageGroup1 As DevExpress.DashboardWin.Bars.SkinPaletteGalleryRibbonPageGroup
 
     ''' <summary>
     ''' InitializeComponent must run first, because it builds the ribbon and the controls that the
@@ -91,6 +37,14 @@ Public Class islemler
     ''' that never creates one.
     ''' </summary>
     Public Shared kulkod, kuladi As String
+    ''' <summary>
+    ''' The rest of the process-wide state, set once by the start (Program.Baslat) from App.config
+    ''' and the master database.
+    ''' </summary>
+    Public Shared Command As SqlClient.SqlCommand
+    Public Shared ApplicationName, SirketName, MasterName, LayoutPath As String
+    Public Shared KulInfo As KullaniciBilgi
+    Public Shared DtKullanicilar As DataTable
 
 
     Public Function sor(ByVal Mesaj As String, ByVal Hatami As Boolean) As DialogResult

@@ -5,7 +5,7 @@ Imports System.Data.SqlClient
 
 Public Class FrmUser
     Dim isl As New islemler
-    Dim Baglan As New SqlConnection(TfonCommon.Islemler.Command.Connection.ConnectionString)
+    Dim Baglan As New SqlConnection(Islemler.Command.Connection.ConnectionString)
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         Try
             Me.Close()

@@ -324,7 +324,7 @@ WHERE MENUID=@MENUID;"
             cmd.Parameters.AddWithValue("@MENU", txtid.Text)
             da2.Fill(dt2)
             For i = 0 To dt2.Rows.Count - 1
-                Dim kayitkullanici As String = dt2(i)("TISYETKIKULKOD").ToString.Trim
+                Dim kayitkullanici As String = dt2.Rows(i)("TISYETKIKULKOD").ToString.Trim
                 For s = 0 To GridViewYetkiListesi.DataRowCount - 1
                     If GridViewYetkiListesi.GetRowCellValue(s, "KULKOD").ToString = kayitkullanici Then
                         GridViewYetkiListesi.SelectRow(s)

@@ -1,4 +1,0 @@
-Partial Class FrmDesinger
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
