@@ -295,7 +295,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Sub ShowPages()
             tabs.TabPages.Clear()
             For Each page In VisiblePages
-                Dim tab As New TabPage(page.Text) With {.Tag = page}
+                Dim tab As New TabPage(If(page.Text, page.Name)) With {.Tag = page}
                 Dim groups As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False}
                 For Each group In page.Groups.Where(Function(g) g.Visible)
                     groups.Controls.Add(GroupBox(group))
@@ -306,7 +306,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         Private Function GroupBox(group As RibbonPageGroup) As Control
-            Dim box As New GroupBox With {.Text = group.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Tag = group}
+            Dim box As New GroupBox With {.Text = If(group.Text, group.Name), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .Tag = group}
             Dim buttons As New FlowLayoutPanel With {.Location = New Point(4, 16), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False}
             For Each link In group.ItemLinks
                 Dim item = link.Item

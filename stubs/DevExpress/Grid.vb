@@ -150,7 +150,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             selected.Clear()
             focused = If(rows IsNot Nothing AndAlso rows.Count > 0, 0, -1)
             If Table Is Nothing Then Return
-            RemoveHandler Table.SelectionChanged, AddressOf TableSelectionChanged
+            RemoveHandler Table.MouseUp, AddressOf TableSelectionChanged
+            RemoveHandler Table.KeyUp, AddressOf TableSelectionChanged
             RemoveHandler Table.CurrentCellChanged, AddressOf TableCurrentCellChanged
             RemoveHandler Table.DataBindingComplete, AddressOf TableBound
             RemoveHandler Table.CellFormatting, AddressOf TableCellFormatting
@@ -163,7 +164,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Finally
                 syncing = False
             End Try
-            AddHandler Table.SelectionChanged, AddressOf TableSelectionChanged
+            AddHandler Table.MouseUp, AddressOf TableSelectionChanged
+            AddHandler Table.KeyUp, AddressOf TableSelectionChanged
             AddHandler Table.CurrentCellChanged, AddressOf TableCurrentCellChanged
             AddHandler Table.DataBindingComplete, AddressOf TableBound
             AddHandler Table.CellFormatting, AddressOf TableCellFormatting
@@ -279,6 +281,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ShowSelection()
         End Sub
 
+        ''' <summary>The user's clicks and keys select rows; the grid's own changes (binding, focus) do not.</summary>
         Private Sub TableSelectionChanged(sender As Object, e As EventArgs)
             If syncing OrElse Table.Rows.Count <> DataRowCount Then Return
             selected.Clear()

@@ -19,13 +19,20 @@ Public Class BaslatTests
     End Sub
 
     <Fact>
-    Public Sub Baslat_EkranAdiYoksaTasarimciyiBekleFormununArkasindaAcar()
-        Dim form = Program.Baslat("")
-        Assert.IsType(Of FrmDesinger)(form)
+    Public Sub Baslat_EkranAdiYoksaTasarimciyiBekleFormununArkasindaAcar_YukleninceBekleFormuKapanir()
+        Dim form = DirectCast(Program.Baslat(""), FrmDesinger)
         Assert.Single(Application.OpenForms.OfType(Of DefaultWaitForm)())
         form.Show()
         Application.DoEvents()
         Assert.Empty(Application.OpenForms.OfType(Of DefaultWaitForm)())
+        Assert.Equal({"HomeRibbonPage1", "DataSourceRibbonPage1", "ViewRibbonPage1"}, form.RibbonControl1.VisiblePages.Select(Function(p) p.Name))
+        Assert.Equal(3, Kontroller(Of TabControl)(form.RibbonControl1).Single().TabPages.Count)
+        Dim dugmeler = Kontroller(Of Button)(form.RibbonControl1).Select(Function(b) b.Text).ToList()
+        Assert.Contains("FileNewBarItem1", dugmeler)
+        Assert.Contains("DashboardSkinDropDownButtonItem1", dugmeler)
+        Assert.DoesNotContain("DashboardSkinsBarItem1", dugmeler)
+        Assert.True(form.DashboardDesigner1.Visible)
+        Assert.Equal(DockStyle.Fill, form.DashboardDesigner1.Dock)
         form.Close()
         form.Dispose()
     End Sub

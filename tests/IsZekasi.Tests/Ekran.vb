@@ -30,6 +30,12 @@ Public Module Ekran
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Presses a key on the form, where the keyboard's keys arrive first.</summary>
+    Public Sub Tus(form As Form, tus As Keys)
+        GetType(Form).GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, {New Message(), tus})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>Double-clicks the grid, on its focused row.</summary>
     Public Sub CiftTikla(grid As Control)
         GetType(Control).GetMethod("OnDoubleClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {EventArgs.Empty})
