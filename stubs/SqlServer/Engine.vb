@@ -75,7 +75,7 @@ Public Class Engine
                 While reader.Read()
                     Dim values(reader.FieldCount - 1) As Object
                     For i = 0 To reader.FieldCount - 1
-                        values(i) = If(reader.IsDBNull(i), Nothing, reader.GetValue(i))
+                        values(i) = If(reader.IsDBNull(i), Nothing, If(result.ColumnTypes(i) Is GetType(Boolean), Bit(reader, i), reader.GetValue(i)))
                     Next
                     result.Rows.Add(values)
                 End While
@@ -83,6 +83,15 @@ Public Class Engine
             End Using
             Return result
         End Using
+    End Function
+
+    ''' <summary>A BIT column's value: stored as 0/1, or as the text 'True'/'False' that SQL Server would have converted.</summary>
+    Private Shared Function Bit(reader As SqliteDataReader, i As Integer) As Boolean
+        Try
+            Return Boolean.Parse(reader.GetString(i))
+        Catch ex As Exception
+            Return CBool(reader.GetValue(i))
+        End Try
     End Function
 
     ''' <summary>Splits a batch at the semicolons that stand outside strings and brackets.</summary>

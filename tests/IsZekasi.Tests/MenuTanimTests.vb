@@ -110,6 +110,28 @@ Public Class MenuTanimTests
     End Sub
 
     <Fact>
+    Public Sub Kaydet_VeritabaniHatasiniMesajiylaGosterirVeEkraniKorur()
+        Dim form = DirectCast(Ac("Frm_MenuTanim"), Frm_MenuTanim)
+        form.txtDOSYANAME.Text = "Hata.repx"
+        form.txtgategoriana.Text = "Satış"
+        form.txtgategori1.Text = "Aylık"
+        Dim sirket = islemler.SirketName
+        islemler.SirketName = "YOKSIRKET"
+        Try
+            Using kutular As New Kutular(DialogResult.OK, DialogResult.OK)
+                Tikla(form, "Kaydet")
+                Assert.Equal(AskSave, kutular.Mesajlar(0))
+                Assert.Contains("no such table: YOKSIRKET.TRPRMENU", kutular.Mesajlar(1))
+            End Using
+        Finally
+            islemler.SirketName = sirket
+        End Try
+        Assert.Equal("Hata.repx", form.txtDOSYANAME.Text)
+        Assert.Equal(0, Sorgu("SELECT * FROM SIRKET..TRPRMENU WHERE DOSYANAME='Hata.repx'").Rows.Count)
+        Kapat(form)
+    End Sub
+
+    <Fact>
     Public Sub CiftTiklama_MenuyuVeYetkililerini_Yukler_KaydetSecilenlerleDegistirir()
         Dim id = MenuEkle("Duzelt.repx", "ADMIN", "MEHMET")
         Dim form = DirectCast(Ac("Frm_MenuTanim"), Frm_MenuTanim)
