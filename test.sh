@@ -13,7 +13,8 @@ server=$!
 trap 'kill $server 2>/dev/null; rm -rf "$data"' EXIT
 for _ in $(seq 50); do grep -q listening "$data/server.log" && break; sleep 0.2; done
 grep -q listening "$data/server.log" || { cat "$data/server.log"; exit 1; }
-runner=$(ls -d ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48)
+packages=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")
+runner="$packages/xunit.runner.console/2.9.3/tools/net48"
 status=0
 (cd tests/IsZekasi.Tests/bin/Debug/net48 && xvfb-run -a mono "$runner/xunit.console.exe" IsZekasi.Tests.dll \
     -parallel none -noshadow -xml "$data/results.xml" "$@") || status=$?
