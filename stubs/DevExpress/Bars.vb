@@ -286,7 +286,7 @@ Namespace DevExpress.XtraBars.Ribbon
         End Sub
 
         ''' <summary>The pages shown: the ribbon's own, then those of its visible categories.</summary>
-        Public ReadOnly Property VisiblePages As IEnumerable(Of RibbonPage)
+        Private ReadOnly Property VisiblePages As IEnumerable(Of RibbonPage)
             Get
                 Return Pages.Concat(PageCategories.Where(Function(c) c.Visible).SelectMany(Function(c) c.Pages)).Where(Function(p) p.Visible)
             End Get

@@ -211,12 +211,7 @@ Namespace DevExpress.XtraEditors
 
     Public Class XtraMessageBoxForm
         Inherits Form
-        Public ReadOnly Property Message As String
-        Public ReadOnly Property MessageIcon As MessageBoxIcon
-
         Public Sub New(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon)
-            Message = text
-            MessageIcon = icon
             Me.Text = caption
             FormBorderStyle = FormBorderStyle.FixedDialog
             StartPosition = FormStartPosition.CenterScreen
@@ -261,23 +256,6 @@ Namespace DevExpress.XtraEditors
                 Case MessageBoxIcon.Information : Return SystemIcons.Information
                 Case Else : Return Nothing
             End Select
-        End Function
-
-        ''' <summary>Presses the button that gives this result, as a click on it would.</summary>
-        Public Sub Press(result As DialogResult)
-            For Each button In AllButtons(Me)
-                If DirectCast(button, Button).DialogResult = result Then DirectCast(button, Button).PerformClick() : Return
-            Next
-            Throw New InvalidOperationException("The box has no " & result.ToString() & " button.")
-        End Sub
-
-        Private Shared Iterator Function AllButtons(parent As Control) As IEnumerable(Of Control)
-            For Each child As Control In parent.Controls
-                If TypeOf child Is Button Then Yield child
-                For Each inner In AllButtons(child)
-                    Yield inner
-                Next
-            Next
         End Function
     End Class
 

@@ -82,8 +82,9 @@ Public Class Kutular
     Private Sub Zamanlayici_Tick(sender As Object, e As EventArgs) Handles Zamanlayici.Tick
         For Each kutu In Application.OpenForms.OfType(Of XtraMessageBoxForm)().ToList()
             If Not kutu.Visible Then Continue For
-            Mesajlar.Add(kutu.Message)
-            kutu.Press(If(cevaplar.Count > 0, cevaplar.Dequeue(), DialogResult.OK))
+            Mesajlar.Add(Kontroller(Of Label)(kutu).Single().Text)
+            Dim cevap = If(cevaplar.Count > 0, cevaplar.Dequeue(), DialogResult.OK)
+            Kontroller(Of Button)(kutu).Single(Function(b) b.DialogResult = cevap).PerformClick()
         Next
     End Sub
 
