@@ -23,6 +23,14 @@ Public Class MenuTanimTests
         CiftTikla(form.GridControl1)
     End Sub
 
+    Private Shared Function Doldurulmus(dosya As String, ana As String, alt1 As String) As Frm_MenuTanim
+        Dim form = DirectCast(Ac("Frm_MenuTanim"), Frm_MenuTanim)
+        form.txtDOSYANAME.Text = dosya
+        form.txtgategoriana.Text = ana
+        form.txtgategori1.Text = alt1
+        Return form
+    End Function
+
     Private Shared Function Secili(form As Frm_MenuTanim) As String()
         Dim view = form.GridViewYetkiListesi
         Return Enumerable.Range(0, view.DataRowCount).Where(Function(i) view.IsRowSelected(i)).Select(Function(i) view.GetRowCellValue(i, "KULKOD").ToString()).ToArray()
@@ -71,10 +79,7 @@ Public Class MenuTanimTests
 
     <Fact>
     Public Sub Kaydet_OnaylananYeniMenuyuEklerVeKullaniciyaYetkiVerir()
-        Dim form = DirectCast(Ac("Frm_MenuTanim"), Frm_MenuTanim)
-        form.txtDOSYANAME.Text = "Ekle.repx"
-        form.txtgategoriana.Text = "Üretim"
-        form.txtgategori1.Text = "Günlük"
+        Dim form = Doldurulmus("Ekle.repx", "Üretim", "Günlük")
         Using kutular As New Kutular(DialogResult.Cancel)
             Tikla(form, "Kaydet")
             Assert.Equal({AskSave}, kutular.Mesajlar)
@@ -111,10 +116,7 @@ Public Class MenuTanimTests
 
     <Fact>
     Public Sub Kaydet_VeritabaniHatasiniMesajiylaGosterirVeEkraniKorur()
-        Dim form = DirectCast(Ac("Frm_MenuTanim"), Frm_MenuTanim)
-        form.txtDOSYANAME.Text = "Hata.repx"
-        form.txtgategoriana.Text = "Satış"
-        form.txtgategori1.Text = "Aylık"
+        Dim form = Doldurulmus("Hata.repx", "Satış", "Aylık")
         Dim sirket = islemler.SirketName
         islemler.SirketName = "YOKSIRKET"
         Try
