@@ -126,6 +126,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly selected As New HashSet(Of DataRow)
         Private focused As Integer = -1
         Private syncing As Boolean
+        Private ctrlClick As Boolean
         Public ReadOnly Property Columns As New GridColumnCollection
         Public ReadOnly Property OptionsView As New GridOptionsView
         Public ReadOnly Property OptionsBehavior As New GridOptionsBehavior
@@ -150,6 +151,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             selected.Clear()
             focused = If(rows IsNot Nothing AndAlso rows.Count > 0, 0, -1)
             If Table Is Nothing Then Return
+            RemoveHandler Table.MouseDown, AddressOf TableMouseDown
             RemoveHandler Table.MouseUp, AddressOf TableSelectionChanged
             RemoveHandler Table.KeyUp, AddressOf TableSelectionChanged
             RemoveHandler Table.CurrentCellChanged, AddressOf TableCurrentCellChanged
@@ -164,6 +166,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Finally
                 syncing = False
             End Try
+            AddHandler Table.MouseDown, AddressOf TableMouseDown
             AddHandler Table.MouseUp, AddressOf TableSelectionChanged
             AddHandler Table.KeyUp, AddressOf TableSelectionChanged
             AddHandler Table.CurrentCellChanged, AddressOf TableCurrentCellChanged
@@ -234,7 +237,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Public Sub ClearColumnsFilter()
-            If rows IsNot Nothing Then rows.RowFilter = ""
+            If rows Is Nothing Then Return
+            rows.RowFilter = ""
+            ShowSelection()
         End Sub
 
         ''' <summary>This stand-in has no find panel, so there is no find text to clear.</summary>
@@ -281,13 +286,26 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ShowSelection()
         End Sub
 
-        ''' <summary>The user's clicks and keys select rows; the grid's own changes (binding, focus) do not.</summary>
+        ''' <summary>The user's clicks and keys select rows; the grid's own changes (binding, focus) do not.
+        ''' With MultiSelect on, Ctrl+click toggles the clicked row alone and leaves the others as they were.</summary>
         Private Sub TableSelectionChanged(sender As Object, e As EventArgs)
             If syncing OrElse Table.Rows.Count <> DataRowCount Then Return
+            Dim click = TryCast(e, MouseEventArgs)
+            If click IsNot Nothing AndAlso ctrlClick Then
+                Dim hit = Table.HitTest(click.X, click.Y).RowIndex
+                If hit >= 0 AndAlso Not selected.Remove(rows(hit).Row) Then selected.Add(rows(hit).Row)
+                ShowSelection()
+                Return
+            End If
             selected.Clear()
             For Each row As DataGridViewRow In Table.SelectedRows
                 selected.Add(rows(row.Index).Row)
             Next
+        End Sub
+
+        ''' <summary>Notes whether Ctrl is held as the click begins, as the key may be let go before the click ends.</summary>
+        Private Sub TableMouseDown(sender As Object, e As MouseEventArgs)
+            ctrlClick = OptionsSelection.MultiSelect AndAlso (Control.ModifierKeys And Keys.Control) = Keys.Control
         End Sub
 
         Private Sub TableCurrentCellChanged(sender As Object, e As EventArgs)
