@@ -6,6 +6,8 @@ Imports System.Data.SqlClient
 Public Class FrmUser
     Dim isl As New islemler
     Dim Baglan As New SqlConnection(Islemler.Command.Connection.ConnectionString)
+    ' The stored password of the user loaded by a double-click; saving it unchanged keeps it as it is.
+    Dim kayitliSifre As String = ""
     Private Sub BarButtonItem4_ItemClick(sender As Object, e As ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         Try
             Me.Close()
@@ -36,7 +38,7 @@ Public Class FrmUser
             End If
 
 
-            If txtkuladi.Text = "" Then
+            If txtkuladi.Text.Trim() = "" Then
                 isl.mesaj("Lütfen Kullanıcı Adı Giriniz ...", True)
                 Return
             End If
@@ -71,7 +73,7 @@ Public Class FrmUser
                 sql.CommandText = "INSERT INTO [USER](USERKOD,USERNAME,USERPASSWORD)
 VALUES(@kod,@ad,@sifre);"
                 sql.Parameters.AddWithValue("@ad", txtkuladi.Text.Trim())
-                sql.Parameters.AddWithValue("@sifre", txtsifre.Text.Trim())
+                sql.Parameters.AddWithValue("@sifre", SifreOzeti(txtsifre.Text.Trim()))
                 sql.ExecuteNonQuery()
 
             Else
@@ -80,7 +82,7 @@ VALUES(@kod,@ad,@sifre);"
                 sql.CommandText = "UPDATE [USER] SET USERNAME=@ad,USERPASSWORD=@sifre
 WHERE USERID=@id;"
                 sql.Parameters.AddWithValue("@ad", txtkuladi.Text.Trim())
-                sql.Parameters.AddWithValue("@sifre", txtsifre.Text.Trim())
+                sql.Parameters.AddWithValue("@sifre", If(txtsifre.Text.Trim() = kayitliSifre, kayitliSifre, SifreOzeti(txtsifre.Text.Trim())))
                 sql.Parameters.AddWithValue("@id", txtid.Text.Trim())
                 sql.ExecuteNonQuery()
             End If
@@ -92,6 +94,7 @@ WHERE USERID=@id;"
             txtsifre.Text = ""
             txtkulkod.Properties.ReadOnly = False
             isl.mesaj("Kayıt İşlemi Başarıyla Tamamlandı ...", False)
+            Liste()
         Catch ex As Exception
             If Baglan.State = 1 Then Baglan.Close()
             isl.hata(ex)
@@ -105,7 +108,8 @@ WHERE USERID=@id;"
             txtid.Text = drow("USERID").ToString().Trim()
             txtkulkod.Text = drow("USERKOD").ToString().Trim()
             txtkuladi.Text = drow("USERNAME").ToString().Trim()
-            txtsifre.Text = drow("USERPASSWORD").ToString.Trim()
+            kayitliSifre = drow("USERPASSWORD").ToString.Trim()
+            txtsifre.Text = kayitliSifre
         Catch ex As Exception
 
         End Try
@@ -134,8 +138,10 @@ WHERE USERID=@id;"
             txtsifre.Text = ""
             txtkulkod.Properties.ReadOnly = False
             isl.mesaj("Kayıt İşlemi Başarıyla Silindi ...", False)
+            Liste()
         Catch ex As Exception
-
+            If Baglan.State = 1 Then Baglan.Close()
+            isl.hata(ex)
         End Try
     End Sub
 
@@ -158,8 +164,23 @@ WHERE USERID=@id;"
             If Baglan.State = 1 Then Baglan.Close()
 
         Catch ex As Exception
-
+            If Baglan.State = 1 Then Baglan.Close()
+            isl.hata(ex)
         End Try
 
     End Sub
+
+    ''' <summary>
+    ''' What is stored for a password: PBKDF2 (HMAC-SHA256, 100000 rounds) with a new random 16-byte salt,
+    ''' the salt followed by the 16-byte key, in Base64 (44 characters).
+    ''' </summary>
+    Function SifreOzeti(sifre As String) As String
+        Dim tuz(15) As Byte
+        Using rastgele = Security.Cryptography.RandomNumberGenerator.Create()
+            rastgele.GetBytes(tuz)
+        End Using
+        Using pbkdf2 As New Security.Cryptography.Rfc2898DeriveBytes(sifre, tuz, 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(tuz.Concat(pbkdf2.GetBytes(16)).ToArray())
+        End Using
+    End Function
 End Class

@@ -1,3 +1,5 @@
+Imports System.Security.Cryptography
+
 Public Class FrmUserTests
 
     Private Shared Function Kullanici(kod As String) As DataTable
@@ -16,14 +18,26 @@ Public Class FrmUserTests
         CiftTikla(form.GridControl1)
     End Sub
 
+    Private Shared Function Kodlar(form As FrmUser) As List(Of String)
+        Return Enumerable.Range(0, form.GridView1.DataRowCount).Select(Function(i) form.GridView1.GetRowCellValue(i, "USERKOD").ToString()).ToList()
+    End Function
+
+    ''' <summary>Whether the stored value is the password's PBKDF2 (HMAC-SHA256, 100000 rounds): 16 bytes of salt, then 16 of key.</summary>
+    Private Shared Function Ozetlenmis(kayitli As Object, sifre As String) As Boolean
+        Dim bayt = Convert.FromBase64String(kayitli.ToString())
+        Using pbkdf2 As New Rfc2898DeriveBytes(sifre, bayt.Take(16).ToArray(), 100000, HashAlgorithmName.SHA256)
+            Return bayt.Length = 32 AndAlso bayt.Skip(16).SequenceEqual(pbkdf2.GetBytes(16))
+        End Using
+    End Function
+
     <Fact>
     Public Sub Acilis_KullanicilariKodSirasiylaListeler()
         Sorgu("INSERT INTO [USER](USERKOD,USERNAME,USERPASSWORD) VALUES('LISTE2','Liste İki','x');INSERT INTO [USER](USERKOD,USERNAME,USERPASSWORD) VALUES('LISTE1','Liste Bir','x')")
         Dim form = DirectCast(Ac("FrmUser"), FrmUser)
-        Dim kodlar = Enumerable.Range(0, form.GridView1.DataRowCount).Select(Function(i) form.GridView1.GetRowCellValue(i, "USERKOD").ToString()).ToList()
-        Assert.Equal(Sorgu("SELECT COUNT(*) FROM [USER]").Rows(0)(0), CLng(kodlar.Count))
-        Assert.Equal(kodlar.OrderBy(Function(k) k, StringComparer.Ordinal), kodlar)
-        Assert.Contains("LISTE1", kodlar)
+        Dim liste = Kodlar(form)
+        Assert.Equal(Sorgu("SELECT COUNT(*) FROM [USER]").Rows(0)(0), CLng(liste.Count))
+        Assert.Equal(liste.OrderBy(Function(k) k, StringComparer.Ordinal), liste)
+        Assert.Contains("LISTE1", liste)
         Kapat(form)
     End Sub
 
@@ -37,8 +51,9 @@ Public Class FrmUserTests
         End Using
         Dim satir = Kullanici("YENI1").Rows(0)
         Assert.Equal("Yeni Kullanıcı", satir("USERNAME"))
-        Assert.Equal("gizli", satir("USERPASSWORD"))
+        Assert.True(Ozetlenmis(satir("USERPASSWORD"), "gizli"))
         Assert.Equal("", form.txtkulkod.Text)
+        Assert.Contains("YENI1", Kodlar(form))
         Kapat(form)
     End Sub
 
@@ -62,20 +77,28 @@ Public Class FrmUserTests
 
     <Fact>
     Public Sub CiftTiklama_KullaniciyiYukler_KaydetGunceller_YeniTemizler()
-        Sorgu("INSERT INTO [USER](USERKOD,USERNAME,USERPASSWORD) VALUES('DUZELT','Eski Ad','eski')")
         Dim form = DirectCast(Ac("FrmUser"), FrmUser)
+        Doldur(form, "DUZELT", "Eski Ad", "eski")
+        Using New Kutular()
+            Tikla(form, "Kaydet")
+        End Using
         Sec(form, "DUZELT")
         Assert.Equal("Eski Ad", form.txtkuladi.Text)
-        Assert.Equal("eski", form.txtsifre.Text)
+        Assert.NotEqual("eski", form.txtsifre.Text)
         Assert.True(form.txtkulkod.Properties.ReadOnly)
         form.txtkuladi.Text = "Yeni Ad"
+        Using New Kutular()
+            Tikla(form, "Kaydet")
+        End Using
+        Assert.True(Ozetlenmis(Kullanici("DUZELT").Rows(0)("USERPASSWORD"), "eski"))
+        Sec(form, "DUZELT")
         form.txtsifre.Text = "yeni"
         Using New Kutular()
             Tikla(form, "Kaydet")
         End Using
         Dim satir = Kullanici("DUZELT").Rows(0)
         Assert.Equal("Yeni Ad", satir("USERNAME"))
-        Assert.Equal("yeni", satir("USERPASSWORD"))
+        Assert.True(Ozetlenmis(satir("USERPASSWORD"), "yeni"))
         Assert.Equal(1, Kullanici("DUZELT").Rows.Count)
 
         Sec(form, "DUZELT")
@@ -99,6 +122,7 @@ Public Class FrmUserTests
             Assert.Equal({"", "Kayıt İşlemi Başarıyla Silindi ..."}, kutular.Mesajlar)
         End Using
         Assert.Equal(0, Kullanici("SILINECEK").Rows.Count)
+        Assert.DoesNotContain("SILINECEK", Kodlar(form))
         Tikla(form, "Kapat")
         Assert.True(form.IsDisposed OrElse Not form.Visible)
     End Sub
