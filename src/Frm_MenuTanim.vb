@@ -53,6 +53,7 @@ WHERE
             GridControl2.DataSource = DT
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Hata(ex)
         End Try
     End Sub
@@ -232,6 +233,7 @@ WHERE MENUID=@MENUID;"
             viewlist.VeriListeAyar(50)
 
             KullaniciGetir()
+            personelGetir()
             liste()
         Catch ex As Exception
 
@@ -312,8 +314,10 @@ WHERE MENUID=@MENUID;"
             Baglan.Open()
             Dim cmd As New SqlCommand()
             ' The selection is cleared first so that only users stored for this entry end up
-            ' selected.
+            ' selected, and the filters too, as DataRowCount counts only the rows that pass them.
             GridViewYetkiListesi.ClearSelection()
+            GridViewYetkiListesi.ClearColumnsFilter()
+            GridViewYetkiListesi.ClearFindFilter()
             Dim dt2 As New DataTable
             ' The adapter holds the command object itself, so the CommandText and parameter set
             ' after this line are what Fill runs.
@@ -331,9 +335,11 @@ WHERE MENUID=@MENUID;"
                     End If
                 Next
             Next
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
 
         Catch ex As Exception
-
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Msg.Hata(ex)
         End Try
     End Sub
     Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
@@ -365,6 +371,7 @@ WHERE MENUID=@MENUID;"
             yeni()
             liste()
         Catch ex As Exception
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Hata(ex)
         End Try
     End Sub

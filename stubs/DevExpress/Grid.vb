@@ -242,6 +242,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             ShowSelection()
         End Sub
 
+        ''' <summary>The view's filter, as a DataView row filter ("[KULKOD] &lt;&gt; 'X'"); ClearColumnsFilter clears it.</summary>
+        Public Property ActiveFilterString As String
+            Get
+                Return If(rows Is Nothing, "", rows.RowFilter)
+            End Get
+            Set(value As String)
+                rows.RowFilter = value
+                ShowSelection()
+            End Set
+        End Property
+
         ''' <summary>This stand-in has no find panel, so there is no find text to clear.</summary>
         Public Sub ClearFindFilter()
         End Sub

@@ -137,8 +137,8 @@ Public Class MenuTanimTests
     Public Sub CiftTiklama_MenuyuVeYetkililerini_Yukler_KaydetSecilenlerleDegistirir()
         Dim id = MenuEkle("Duzelt.repx", "ADMIN", "MEHMET")
         Dim form = DirectCast(Ac("Frm_MenuTanim"), Frm_MenuTanim)
-        Tikla(form, "Yeni")
         Assert.Equal({"ADMIN", "AYSE", "MEHMET"}, Enumerable.Range(0, form.GridViewYetkiListesi.DataRowCount).Select(Function(i) form.GridViewYetkiListesi.GetRowCellValue(i, "KULKOD").ToString()))
+        form.GridViewYetkiListesi.ActiveFilterString = "[KULKOD] <> 'MEHMET'"
         MenuAc(form, "Duzelt.repx")
         Assert.Equal(CStr(id), form.txtid.Text)
         Assert.Equal({"Duzelt.repx", "Satış", "Aylık", ""}, {form.txtDOSYANAME.Text, form.txtgategoriana.Text, form.txtgategori1.Text, form.txtgategori2.Text})
