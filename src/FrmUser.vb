@@ -50,7 +50,7 @@ Public Class FrmUser
             End If
 
 
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Baglan.Open()
             Dim sql As New SqlCommand
             sql.Connection = Baglan
@@ -63,7 +63,7 @@ Public Class FrmUser
                 If okuyucu.Read Then
                     okuyucu.Close()
                     isl.mesaj("Kullanıcı Kodu Daha Önce Tanımlanmış ...", True)
-                    If Baglan.State = 1 Then Baglan.Close()
+                    If Baglan.State = ConnectionState.Open Then Baglan.Close()
                     Return
 
                 End If
@@ -87,7 +87,7 @@ WHERE USERID=@id;"
                 sql.ExecuteNonQuery()
             End If
 
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             txtid.Text = ""
             txtkuladi.Text = ""
             txtkulkod.Text = ""
@@ -96,7 +96,7 @@ WHERE USERID=@id;"
             isl.mesaj("Kayıt İşlemi Başarıyla Tamamlandı ...", False)
             Liste()
         Catch ex As Exception
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             isl.hata(ex)
         End Try
     End Sub
@@ -124,14 +124,14 @@ WHERE USERID=@id;"
             End If
 
 
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Baglan.Open()
             Dim sql As New SqlCommand
             sql.Connection = Baglan
             sql.CommandText = "delete from [USER] WHERE USERID=@id;"
             sql.Parameters.AddWithValue("@id", txtid.Text.Trim())
             sql.ExecuteNonQuery()
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             txtid.Text = ""
             txtkuladi.Text = ""
             txtkulkod.Text = ""
@@ -140,7 +140,7 @@ WHERE USERID=@id;"
             isl.mesaj("Kayıt İşlemi Başarıyla Silindi ...", False)
             Liste()
         Catch ex As Exception
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             isl.hata(ex)
         End Try
     End Sub
@@ -151,7 +151,7 @@ WHERE USERID=@id;"
 
     Sub Liste()
         Try
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Baglan.Open()
             Dim sql As New SqlCommand
             sql.Connection = Baglan
@@ -161,10 +161,10 @@ WHERE USERID=@id;"
             adp.Fill(dt)
             GridControl1.DataSource = dt
 
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
 
         Catch ex As Exception
-            If Baglan.State = 1 Then Baglan.Close()
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             isl.hata(ex)
         End Try
 
