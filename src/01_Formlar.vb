@@ -87,7 +87,7 @@ Public Class islemler
             ' Message and stack trace are joined with a CR LF pair so the trace starts on its own
             ' line. If the exception was never thrown, StackTrace is Nothing and VB string
             ' concatenation treats it as empty, so only the message shows.
-            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message + Chr(13) + Chr(10) + ex.StackTrace, "Obredex Tech", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            DevExpress.XtraEditors.XtraMessageBox.Show(ex.Message + vbCrLf + ex.StackTrace, "Obredex Tech", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Catch exe As Exception
             Throw
         End Try
