@@ -14,7 +14,7 @@ Partial Public Class FrmDesinger
     ''' <summary>
     ''' Runs once the form is loaded, which is when the splash wait form is closed.
     ''' </summary>
-    Private Sub Frm_Tasarim_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmDesinger_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             ' Any exception from closing the default wait form is discarded, so the designer still
             ' finishes loading whether or not a wait form is open.
