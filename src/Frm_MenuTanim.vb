@@ -1,7 +1,7 @@
 Imports System.Data.Sql
 Imports System.Data.SqlClient
 Imports System.Data.OleDb
-Imports Dash = DevExpress.Dashboard.Win
+Imports Dash = DevExpress.DashboardWin
 Imports ObredexCommon
 Imports ObredexCommon.Obredex.Views
 Imports ObredexCommon.Obredex.Editors
