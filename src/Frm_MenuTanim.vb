@@ -25,7 +25,7 @@ Public Class Frm_MenuTanim
             Dim OpenDosya As New DevExpress.XtraEditors.XtraOpenFileDialog
             If OpenDosya.ShowDialog = DialogResult.OK Then
                 ' Only the file name is stored, without its folder.
-                txtDOSYANAME.Text = OpenDosya.SafeFileName.ToString.Trim
+                txtDOSYANAME.Text = OpenDosya.SafeFileName.Trim
             End If
         Catch ex As Exception
 
