@@ -157,7 +157,7 @@ Public Class MenuTanimTests
     End Sub
 
     <Fact>
-    Public Sub Sil_OnaylaninciaMenuyuVeYetkileriniSiler()
+    Public Sub Sil_OnaylanincaMenuyuVeYetkileriniSiler()
         Dim id = MenuEkle("Sil.repx", "ADMIN", "AYSE")
         Dim form = DirectCast(Ac("Frm_MenuTanim"), Frm_MenuTanim)
         MenuAc(form, "Sil.repx")
